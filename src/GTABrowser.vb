@@ -7,6 +7,9 @@ Public Class GTABrowser
         ' KeyPreview lets the form's KeyPress handler see Enter while the address box has focus,
         ' so Enter works like the Go button.
         Me.KeyPreview = True
+        ' Mono's ToolStrip sizes a hosted text box by its text, not by its Size, so the
+        ' designer's width is kept as the box's minimum.
+        browserAddressTextBox.TextBox.MinimumSize = browserAddressTextBox.Size
     End Sub
 
 #Region "Properties"

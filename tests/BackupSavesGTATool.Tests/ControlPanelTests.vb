@@ -1,0 +1,56 @@
+Public Class ControlPanelTests
+    Inherits FormsTest
+
+    <Fact>
+    Public Sub StartCreatesTheThreeBackupFolders()
+        Dim panel As Form1 = ShownForm1()
+        For Each folder As String In {"C:\BackUpSaves\GTA3 Saves\", "C:\BackUpSaves\GTAVC Saves\", "C:\BackUpSaves\GTASA Saves\"}
+            Assert.True(Directory.Exists(Path.GetFullPath(folder)), folder)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EachLinkAndTrayItemCopiesItsOwnGamesSavesToADatedFolder()
+        Dim panel As Form1 = ShownForm1()
+        Dim triggers As New List(Of Action) From {
+            Sub() ClickLink(panel.LinkLabel1), Sub() ClickLink(panel.LinkLabel2), Sub() ClickLink(panel.LinkLabel3),
+            Sub() panel.BackUpSavesForGTA3ToolStripMenuItem.PerformClick(),
+            Sub() panel.BackUpSavesForGTA3ToolStripMenuItem1.PerformClick(),
+            Sub() panel.BackUpSavesForGTA3ToolStripMenuItem2.PerformClick()}
+        For i As Integer = 0 To triggers.Count - 1
+            Dim game As Integer = i Mod 3
+            Dim saves(2), backups(2) As String
+            For g As Integer = 0 To 2
+                saves(g) = NewFolder()
+                backups(g) = NewFolder() & Path.DirectorySeparatorChar
+            Next
+            File.WriteAllText(Path.Combine(saves(game), "GTA3sf1.b"), "slot one")
+            Directory.CreateDirectory(Path.Combine(saves(game), "sub"))
+            File.WriteAllText(Path.Combine(saves(game), "sub", "gta.set"), "settings")
+            My.Settings.gta3savesloc = saves(0) : My.Settings.gta3backuploc = backups(0)
+            My.Settings.vcsavesloc = saves(1) : My.Settings.vcbackuploc = backups(1)
+            My.Settings.sasavesloc = saves(2) : My.Settings.sabackuploc = backups(2)
+
+            triggers(i)()
+
+            Dim target As String = backups(game) & Today.Date
+            Assert.Equal("slot one", File.ReadAllText(Path.Combine(target, "GTA3sf1.b")))
+            Assert.Equal("settings", File.ReadAllText(Path.Combine(target, "sub", "gta.set")))
+            For g As Integer = 0 To 2
+                If g <> game Then Assert.Empty(Directory.GetFileSystemEntries(backups(g)))
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MinimiseToTrayHidesThePanelAndViewControlPanelBringsItBack()
+        Dim panel As Form1 = ShownForm1()
+        ClickLink(panel.LinkLabel7)
+        Assert.False(panel.Visible)
+        Assert.True(panel.NotifyIcon1.Visible)
+
+        panel.ViewControlPanelToolStripMenuItem.PerformClick()
+        Assert.True(panel.Visible)
+        Assert.False(panel.NotifyIcon1.Visible)
+    End Sub
+End Class

@@ -1,0 +1,73 @@
+Public Class GTABrowserTests
+    Inherits FormsTest
+
+    Private Shared Function HelpBrowser() As GTABrowser
+        Dim panel As Form1 = ShownForm1()
+        ClickLink(panel.LinkLabel5)
+        Return My.Forms.GTABrowser
+    End Function
+
+    <Fact>
+    Public Sub HelpAndVisitOpenTheirPagesInGTABrowser()
+        Dim panel As Form1 = ShownForm1()
+        For Each open As Action In {Sub() ClickLink(panel.LinkLabel5), Sub() panel.HelpToolStripMenuItem.PerformClick()}
+            My.Forms.GTABrowser.Dispose()
+            open()
+            Assert.True(My.Forms.GTABrowser.Visible)
+            Assert.Equal("BackUpSaves Online ReadMe - GTABrowser", My.Forms.GTABrowser.Text)
+            Assert.Equal("http://www.gtapage.example/backupsaves/readme.html", My.Forms.GTABrowser.browserAddressTextBox.Text)
+            Assert.Equal("Ready", My.Forms.GTABrowser.browserStatusLabel.Text)
+        Next
+        For Each open As Action In {Sub() Raise(panel.Label2, "OnClick", EventArgs.Empty), Sub() panel.VisitJarjarsGTAPageToolStripMenuItem.PerformClick()}
+            My.Forms.GTABrowser.Dispose()
+            open()
+            Assert.Equal("dalsatra's GTA Page - GTABrowser", My.Forms.GTABrowser.Text)
+            Assert.Equal("http://www.gtapage.example/", My.Forms.GTABrowser.browserAddressTextBox.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TypedAddressGoesWithGoAndWithEnter()
+        Dim browser As GTABrowser = HelpBrowser()
+        Assert.True(browser.browserAddressTextBox.Bounds.Width >= 200)
+        browser.browserAddressTextBox.Text = "http://typed.example/one"
+        browser.browserGoButton.PerformClick()
+        browser.browserAddressTextBox.Text = " http://typed.example/two "
+        PressEnter(browser.browserAddressTextBox.TextBox)
+        browser.browserBackButton.PerformClick()
+        Assert.Equal("http://typed.example/one", browser.browserAddressTextBox.Text)
+        browser.browserForwardButton.PerformClick()
+        Assert.Equal("http://typed.example/two", browser.browserAddressTextBox.Text)
+        Assert.Equal("Ready", browser.browserStatusLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub QuickLinksBackForwardRefreshHomeAndSearch()
+        Dim browser As GTABrowser = HelpBrowser()
+        browser.JarjarsGTAPageToolStripMenuItem.PerformClick()
+        browser.GTAForumsToolStripMenuItem.PerformClick()
+        browser.browserBackButton.PerformClick()
+        Assert.Equal("http://www.dalsatra.example/", browser.browserAddressTextBox.Text)
+        browser.browserForwardButton.PerformClick()
+        Assert.Equal("http://www.gtaforums.com/", browser.browserAddressTextBox.Text)
+        browser.browserForwardButton.PerformClick()
+        Assert.Equal("http://www.gtaforums.com/", browser.browserAddressTextBox.Text)
+        browser.browserAddressTextBox.Text = "typed, not gone to"
+        browser.ToolStripButton1.PerformClick()
+        Assert.Equal("http://www.gtaforums.com/", browser.browserAddressTextBox.Text)
+        browser.browserRefreshButton.PerformClick()
+        Assert.Equal("http://www.dalsatra.example/", browser.browserAddressTextBox.Text)
+        browser.ToolStripButton2.PerformClick()
+        Assert.Equal("http://www.google.com/", browser.browserAddressTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddressThatIsNotAnAbsoluteUrlShowsInvalidUrl()
+        Dim browser As GTABrowser = HelpBrowser()
+        browser.browserAddressTextBox.Text = "not a url"
+        Dim box As Form = WithDialog(Sub() browser.browserGoButton.PerformClick(), Sub(shown) Return)
+        Assert.NotNull(box)
+        Assert.Equal(browser.Text, box.Text)
+        Assert.False(browser.webBrowser1.CanGoBack)
+    End Sub
+End Class
