@@ -1,5 +1,6 @@
 Imports System.Reflection
 
+' Mono's Windows Forms and GDI+ abort when forms are driven from two threads at once.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
