@@ -10,19 +10,19 @@ Public Class GTABrowserTests
     <Fact>
     Public Sub HelpAndVisitOpenTheirPagesInGTABrowser()
         Dim panel As Form1 = ShownForm1()
-        For Each open As Action In {Sub() ClickLink(panel.LinkLabel5), Sub() panel.HelpToolStripMenuItem.PerformClick()}
+        Const readme As String = "http://www.gtapage.example/backupsaves/readme.html"
+        Const gtaPage As String = "http://www.gtapage.example/"
+        For Each page In {
+                (Open:=DirectCast(Sub() ClickLink(panel.LinkLabel5), Action), Title:="BackUpSaves Online ReadMe - GTABrowser", Address:=readme),
+                (Open:=Sub() panel.HelpToolStripMenuItem.PerformClick(), Title:="BackUpSaves Online ReadMe - GTABrowser", Address:=readme),
+                (Open:=Sub() Raise(panel.Label2, "OnClick", EventArgs.Empty), Title:="dalsatra's GTA Page - GTABrowser", Address:=gtaPage),
+                (Open:=Sub() panel.VisitJarjarsGTAPageToolStripMenuItem.PerformClick(), Title:="dalsatra's GTA Page - GTABrowser", Address:=gtaPage)}
             My.Forms.GTABrowser.Dispose()
-            open()
+            page.Open()
             Assert.True(My.Forms.GTABrowser.Visible)
-            Assert.Equal("BackUpSaves Online ReadMe - GTABrowser", My.Forms.GTABrowser.Text)
-            Assert.Equal("http://www.gtapage.example/backupsaves/readme.html", My.Forms.GTABrowser.browserAddressTextBox.Text)
+            Assert.Equal(page.Title, My.Forms.GTABrowser.Text)
+            Assert.Equal(page.Address, My.Forms.GTABrowser.browserAddressTextBox.Text)
             Assert.Equal("Ready", My.Forms.GTABrowser.browserStatusLabel.Text)
-        Next
-        For Each open As Action In {Sub() Raise(panel.Label2, "OnClick", EventArgs.Empty), Sub() panel.VisitJarjarsGTAPageToolStripMenuItem.PerformClick()}
-            My.Forms.GTABrowser.Dispose()
-            open()
-            Assert.Equal("dalsatra's GTA Page - GTABrowser", My.Forms.GTABrowser.Text)
-            Assert.Equal("http://www.gtapage.example/", My.Forms.GTABrowser.browserAddressTextBox.Text)
         Next
     End Sub
 
