@@ -80,6 +80,7 @@ Public Class Form1
     ''' End stops the process at once, skipping form closing events.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.NotifyIcon1.Visible = False
         End
     End Sub
 

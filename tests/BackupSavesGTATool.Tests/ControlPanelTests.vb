@@ -53,4 +53,18 @@ Public Class ControlPanelTests
         Assert.True(panel.Visible)
         Assert.False(panel.NotifyIcon1.Visible)
     End Sub
+
+    <Fact>
+    Public Sub ContactEMailAndMsnItemsShowTheirAddresses()
+        Dim panel As Form1 = ShownForm1()
+        For Each contact In {(Item:=panel.EMailMeToolStripMenuItem, Address:="admin@savetool.example"),
+                             (Item:=panel.TalkToMeOnMSNToolStripMenuItem, Address:="contact_user@mail.example")}
+            Dim message As String = Nothing
+            ' Mono's message box hands the text it shows to UI Automation through UIAMessage.
+            Dim box As Form = WithDialog(Sub() contact.Item.PerformClick(),
+                                         Sub(shown) message = shown.GetType().GetProperty("UIAMessage", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(shown))
+            Assert.NotNull(box)
+            Assert.Contains(contact.Address, message)
+        Next
+    End Sub
 End Class
