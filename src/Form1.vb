@@ -77,10 +77,11 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' End stops the process at once, skipping form closing events.
+    ''' Application.Exit closes the open forms, with their closing events, then End stops the process.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.NotifyIcon1.Visible = False
+        Application.Exit()
         End
     End Sub
 
