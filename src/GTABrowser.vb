@@ -41,7 +41,7 @@ Public Class GTABrowser
 
     Private Sub Navigate()
         Try
-            webBrowser1.Navigate(New Uri(browserUrl))
+            webBrowser1.Navigate(New UriBuilder(browserUrl).Uri)
         Catch
             MessageBox.Show("Invalid Url.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

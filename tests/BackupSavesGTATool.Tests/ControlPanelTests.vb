@@ -10,7 +10,7 @@ Public Class ControlPanelTests
     End Sub
 
     <Fact>
-    Public Sub EachLinkAndTrayItemCopiesItsOwnGamesSavesToADatedFolder()
+    Public Sub EachLinkAndTrayItemCopiesItsOwnGamesSavesToADatedFolderAgainOnTheSameDay()
         Dim panel As Form1 = ShownForm1()
         Dim triggers As New List(Of Action) From {
             Sub() ClickLink(panel.LinkLabel1), Sub() ClickLink(panel.LinkLabel2), Sub() ClickLink(panel.LinkLabel3),
@@ -36,6 +36,9 @@ Public Class ControlPanelTests
             Dim target As String = backups(game) & Today.Date
             Assert.Equal("slot one", File.ReadAllText(Path.Combine(target, "GTA3sf1.b")))
             Assert.Equal("settings", File.ReadAllText(Path.Combine(target, "sub", "gta.set")))
+            File.WriteAllText(Path.Combine(saves(game), "GTA3sf1.b"), "slot one, played on")
+            triggers(i)()
+            Assert.Equal("slot one, played on", File.ReadAllText(Path.Combine(target, "GTA3sf1.b")))
             For g As Integer = 0 To 2
                 If g <> game Then Assert.Empty(Directory.GetFileSystemEntries(backups(g)))
             Next

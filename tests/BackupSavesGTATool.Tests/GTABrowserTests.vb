@@ -62,7 +62,7 @@ Public Class GTABrowserTests
     End Sub
 
     <Fact>
-    Public Sub AddressThatIsNotAnAbsoluteUrlShowsInvalidUrl()
+    Public Sub AddressThatIsNotAUrlShowsInvalidUrl()
         Dim browser As GTABrowser = HelpBrowser()
         browser.browserAddressTextBox.Text = "not a url"
         Dim box As Form = WithDialog(Sub() browser.browserGoButton.PerformClick(), Sub(shown) Return)
