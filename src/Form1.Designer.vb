@@ -36,8 +36,8 @@ Partial Class Form1
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.BackUpSavesForGTA3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BackUpSavesForGTA3ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.BackUpSavesForGTA3ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.BackUpSavesForViceCityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BackUpSavesForSanAndreasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.ViewControlPanelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -186,7 +186,7 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackUpSavesForGTA3ToolStripMenuItem, Me.BackUpSavesForGTA3ToolStripMenuItem1, Me.BackUpSavesForGTA3ToolStripMenuItem2, Me.ToolStripSeparator1, Me.ViewControlPanelToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.ToolStripSeparator3, Me.ContactToolStripMenuItem, Me.HelpToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackUpSavesForGTA3ToolStripMenuItem, Me.BackUpSavesForViceCityToolStripMenuItem, Me.BackUpSavesForSanAndreasToolStripMenuItem, Me.ToolStripSeparator1, Me.ViewControlPanelToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.ToolStripSeparator3, Me.ContactToolStripMenuItem, Me.HelpToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(269, 220)
         '
@@ -198,21 +198,21 @@ Partial Class Form1
         Me.BackUpSavesForGTA3ToolStripMenuItem.Size = New System.Drawing.Size(268, 22)
         Me.BackUpSavesForGTA3ToolStripMenuItem.Text = "BackUpSaves for GTA3"
         '
-        'BackUpSavesForGTA3ToolStripMenuItem1
+        'BackUpSavesForViceCityToolStripMenuItem
         '
-        Me.BackUpSavesForGTA3ToolStripMenuItem1.Image = CType(resources.GetObject("BackUpSavesForGTA3ToolStripMenuItem1.Image"), System.Drawing.Image)
-        Me.BackUpSavesForGTA3ToolStripMenuItem1.Name = "BackUpSavesForGTA3ToolStripMenuItem1"
-        Me.BackUpSavesForGTA3ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D2), System.Windows.Forms.Keys)
-        Me.BackUpSavesForGTA3ToolStripMenuItem1.Size = New System.Drawing.Size(268, 22)
-        Me.BackUpSavesForGTA3ToolStripMenuItem1.Text = "BackUpSaves for Vice City"
+        Me.BackUpSavesForViceCityToolStripMenuItem.Image = CType(resources.GetObject("BackUpSavesForViceCityToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.BackUpSavesForViceCityToolStripMenuItem.Name = "BackUpSavesForViceCityToolStripMenuItem"
+        Me.BackUpSavesForViceCityToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D2), System.Windows.Forms.Keys)
+        Me.BackUpSavesForViceCityToolStripMenuItem.Size = New System.Drawing.Size(268, 22)
+        Me.BackUpSavesForViceCityToolStripMenuItem.Text = "BackUpSaves for Vice City"
         '
-        'BackUpSavesForGTA3ToolStripMenuItem2
+        'BackUpSavesForSanAndreasToolStripMenuItem
         '
-        Me.BackUpSavesForGTA3ToolStripMenuItem2.Image = CType(resources.GetObject("BackUpSavesForGTA3ToolStripMenuItem2.Image"), System.Drawing.Image)
-        Me.BackUpSavesForGTA3ToolStripMenuItem2.Name = "BackUpSavesForGTA3ToolStripMenuItem2"
-        Me.BackUpSavesForGTA3ToolStripMenuItem2.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
-        Me.BackUpSavesForGTA3ToolStripMenuItem2.Size = New System.Drawing.Size(268, 22)
-        Me.BackUpSavesForGTA3ToolStripMenuItem2.Text = "BackUpSaves for San Andreas"
+        Me.BackUpSavesForSanAndreasToolStripMenuItem.Image = CType(resources.GetObject("BackUpSavesForSanAndreasToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.BackUpSavesForSanAndreasToolStripMenuItem.Name = "BackUpSavesForSanAndreasToolStripMenuItem"
+        Me.BackUpSavesForSanAndreasToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
+        Me.BackUpSavesForSanAndreasToolStripMenuItem.Size = New System.Drawing.Size(268, 22)
+        Me.BackUpSavesForSanAndreasToolStripMenuItem.Text = "BackUpSaves for San Andreas"
         '
         'ToolStripSeparator1
         '
@@ -333,8 +333,8 @@ Partial Class Form1
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents BackUpSavesForGTA3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BackUpSavesForGTA3ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BackUpSavesForGTA3ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackUpSavesForViceCityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackUpSavesForSanAndreasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ViewControlPanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

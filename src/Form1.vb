@@ -47,12 +47,12 @@ Public Class Form1
         My.Computer.FileSystem.CopyDirectory(My.Settings.gta3savesloc, My.Settings.gta3backuploc & "" & Today.Date, True)
     End Sub
 
-    Private Sub BackUpSavesForGTA3ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForGTA3ToolStripMenuItem1.Click
+    Private Sub BackUpSavesForViceCityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForViceCityToolStripMenuItem.Click
         ' Same copy as LinkLabel2.
         My.Computer.FileSystem.CopyDirectory(My.Settings.vcsavesloc, My.Settings.vcbackuploc & "" & Today.Date, True)
     End Sub
 
-    Private Sub BackUpSavesForGTA3ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForGTA3ToolStripMenuItem2.Click
+    Private Sub BackUpSavesForSanAndreasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForSanAndreasToolStripMenuItem.Click
         ' Same copy as LinkLabel3.
         My.Computer.FileSystem.CopyDirectory(My.Settings.sasavesloc, My.Settings.sabackuploc & "" & Today.Date, True)
     End Sub

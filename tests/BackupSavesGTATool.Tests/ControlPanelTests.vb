@@ -15,8 +15,8 @@ Public Class ControlPanelTests
         Dim triggers As New List(Of Action) From {
             Sub() ClickLink(panel.LinkLabel1), Sub() ClickLink(panel.LinkLabel2), Sub() ClickLink(panel.LinkLabel3),
             Sub() panel.BackUpSavesForGTA3ToolStripMenuItem.PerformClick(),
-            Sub() panel.BackUpSavesForGTA3ToolStripMenuItem1.PerformClick(),
-            Sub() panel.BackUpSavesForGTA3ToolStripMenuItem2.PerformClick()}
+            Sub() panel.BackUpSavesForViceCityToolStripMenuItem.PerformClick(),
+            Sub() panel.BackUpSavesForSanAndreasToolStripMenuItem.PerformClick()}
         For i As Integer = 0 To triggers.Count - 1
             Dim game As Integer = i Mod 3
             Dim saves(2), backups(2) As String
