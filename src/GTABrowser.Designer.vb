@@ -29,10 +29,10 @@ Partial Class GTABrowser
         Me.browserForwardButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.browserStopButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.browserRefreshButton = New System.Windows.Forms.ToolStripButton()
+        Me.browserHomeButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
+        Me.browserSearchButton = New System.Windows.Forms.ToolStripButton()
         Me.browserSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.browserAddressLabel = New System.Windows.Forms.ToolStripLabel()
         Me.browserAddressTextBox = New System.Windows.Forms.ToolStripTextBox()
@@ -99,7 +99,7 @@ Partial Class GTABrowser
         'simpleBrowserToolStrip
         '
         Me.simpleBrowserToolStrip.Dock = System.Windows.Forms.DockStyle.None
-        Me.simpleBrowserToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.browserBackButton, Me.browserForwardButton, Me.ToolStripSeparator1, Me.browserStopButton, Me.ToolStripButton1, Me.browserRefreshButton, Me.ToolStripSeparator2, Me.ToolStripButton2, Me.browserSeparator, Me.browserAddressLabel, Me.browserAddressTextBox, Me.browserGoButton, Me.ToolStripSplitButton1, Me.ToolStripSeparator3})
+        Me.simpleBrowserToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.browserBackButton, Me.browserForwardButton, Me.ToolStripSeparator1, Me.browserStopButton, Me.browserRefreshButton, Me.browserHomeButton, Me.ToolStripSeparator2, Me.browserSearchButton, Me.browserSeparator, Me.browserAddressLabel, Me.browserAddressTextBox, Me.browserGoButton, Me.ToolStripSplitButton1, Me.ToolStripSeparator3})
         Me.simpleBrowserToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.simpleBrowserToolStrip.Name = "simpleBrowserToolStrip"
         Me.simpleBrowserToolStrip.Size = New System.Drawing.Size(766, 25)
@@ -136,34 +136,34 @@ Partial Class GTABrowser
         Me.browserStopButton.Size = New System.Drawing.Size(49, 22)
         Me.browserStopButton.Text = "Stop"
         '
-        'ToolStripButton1
-        '
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(65, 22)
-        Me.ToolStripButton1.Text = "Refresh"
-        '
         'browserRefreshButton
         '
         Me.browserRefreshButton.Image = CType(resources.GetObject("browserRefreshButton.Image"), System.Drawing.Image)
         Me.browserRefreshButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.browserRefreshButton.Name = "browserRefreshButton"
-        Me.browserRefreshButton.Size = New System.Drawing.Size(54, 22)
-        Me.browserRefreshButton.Text = "Home"
+        Me.browserRefreshButton.Size = New System.Drawing.Size(65, 22)
+        Me.browserRefreshButton.Text = "Refresh"
+        '
+        'browserHomeButton
+        '
+        Me.browserHomeButton.Image = CType(resources.GetObject("browserHomeButton.Image"), System.Drawing.Image)
+        Me.browserHomeButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.browserHomeButton.Name = "browserHomeButton"
+        Me.browserHomeButton.Size = New System.Drawing.Size(54, 22)
+        Me.browserHomeButton.Text = "Home"
         '
         'ToolStripSeparator2
         '
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripButton2
+        'browserSearchButton
         '
-        Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(60, 22)
-        Me.ToolStripButton2.Text = "Search"
+        Me.browserSearchButton.Image = CType(resources.GetObject("browserSearchButton.Image"), System.Drawing.Image)
+        Me.browserSearchButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.browserSearchButton.Name = "browserSearchButton"
+        Me.browserSearchButton.Size = New System.Drawing.Size(60, 22)
+        Me.browserSearchButton.Text = "Search"
         '
         'browserSeparator
         '
@@ -344,10 +344,10 @@ Partial Class GTABrowser
     Friend WithEvents browserForwardButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents browserStopButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents browserRefreshButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents browserHomeButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents browserSearchButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents browserSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents browserAddressLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents browserAddressTextBox As System.Windows.Forms.ToolStripTextBox

@@ -87,9 +87,7 @@ Public Class GTABrowser
         Me.webBrowser1.Stop()
     End Sub
 
-    Private Sub browserRefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browserRefreshButton.Click
-        ' This button is captioned "Home" in the designer, so it opens a fixed page instead of
-        ' reloading.
+    Private Sub browserHomeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browserHomeButton.Click
         Me.webBrowser1.Navigate("www.dalsatra.example")
     End Sub
 
@@ -159,8 +157,7 @@ Public Class GTABrowser
         Me.webBrowser1.Navigate("http://www.gta4.net/")
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        ' ToolStripButton1 is captioned "Refresh" and reloads the current page.
+    Private Sub browserRefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browserRefreshButton.Click
         Me.webBrowser1.Refresh()
     End Sub
 
@@ -168,8 +165,7 @@ Public Class GTABrowser
         Me.webBrowser1.Navigate("http://www.gtauniverse.net")
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        ' ToolStripButton2 is captioned "Search".
+    Private Sub browserSearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browserSearchButton.Click
         Me.webBrowser1.Navigate("http://www.google.com")
     End Sub
 End Class

@@ -53,11 +53,11 @@ Public Class GTABrowserTests
         browser.browserForwardButton.PerformClick()
         Assert.Equal("http://www.gtaforums.com/", browser.browserAddressTextBox.Text)
         browser.browserAddressTextBox.Text = "typed, not gone to"
-        browser.ToolStripButton1.PerformClick()
-        Assert.Equal("http://www.gtaforums.com/", browser.browserAddressTextBox.Text)
         browser.browserRefreshButton.PerformClick()
+        Assert.Equal("http://www.gtaforums.com/", browser.browserAddressTextBox.Text)
+        browser.browserHomeButton.PerformClick()
         Assert.Equal("http://www.dalsatra.example/", browser.browserAddressTextBox.Text)
-        browser.ToolStripButton2.PerformClick()
+        browser.browserSearchButton.PerformClick()
         Assert.Equal("http://www.google.com/", browser.browserAddressTextBox.Text)
     End Sub
 
