@@ -43,7 +43,7 @@ Partial Class GTABrowser
         Me.StevemsGTAPageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OcramsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GTAForumsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GTAGARAGToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GTAGarageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GTAToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GTADownloadscomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GTAmodsdeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -195,7 +195,7 @@ Partial Class GTABrowser
         'ToolStripSplitButton1
         '
         Me.ToolStripSplitButton1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.JarjarsGTAPageToolStripMenuItem, Me.GTAUniverseToolStripMenuItem, Me.StevemsGTAPageToolStripMenuItem, Me.OcramsToolStripMenuItem, Me.GTAForumsToolStripMenuItem, Me.GTAGARAGToolStripMenuItem, Me.GTAToolsToolStripMenuItem, Me.GTADownloadscomToolStripMenuItem, Me.GTAmodsdeToolStripMenuItem, Me.GTAActioncomToolStripMenuItem, Me.TheGTANetworkToolStripMenuItem, Me.PatrickWGTAModdingToolStripMenuItem})
+        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.JarjarsGTAPageToolStripMenuItem, Me.GTAUniverseToolStripMenuItem, Me.StevemsGTAPageToolStripMenuItem, Me.OcramsToolStripMenuItem, Me.GTAForumsToolStripMenuItem, Me.GTAGarageToolStripMenuItem, Me.GTAToolsToolStripMenuItem, Me.GTADownloadscomToolStripMenuItem, Me.GTAmodsdeToolStripMenuItem, Me.GTAActioncomToolStripMenuItem, Me.TheGTANetworkToolStripMenuItem, Me.PatrickWGTAModdingToolStripMenuItem})
         Me.ToolStripSplitButton1.Image = CType(resources.GetObject("ToolStripSplitButton1.Image"), System.Drawing.Image)
         Me.ToolStripSplitButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitButton1.Name = "ToolStripSplitButton1"
@@ -232,11 +232,11 @@ Partial Class GTABrowser
         Me.GTAForumsToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
         Me.GTAForumsToolStripMenuItem.Text = "GTAForums"
         '
-        'GTAGARAGToolStripMenuItem
+        'GTAGarageToolStripMenuItem
         '
-        Me.GTAGARAGToolStripMenuItem.Name = "GTAGARAGToolStripMenuItem"
-        Me.GTAGARAGToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
-        Me.GTAGARAGToolStripMenuItem.Text = "GTAGarage"
+        Me.GTAGarageToolStripMenuItem.Name = "GTAGarageToolStripMenuItem"
+        Me.GTAGarageToolStripMenuItem.Size = New System.Drawing.Size(193, 22)
+        Me.GTAGarageToolStripMenuItem.Text = "GTAGarage"
         '
         'GTAToolsToolStripMenuItem
         '
@@ -358,7 +358,7 @@ Partial Class GTABrowser
     Friend WithEvents StevemsGTAPageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OcramsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GTAForumsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GTAGARAGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GTAGarageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GTAToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GTADownloadscomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GTAmodsdeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -60,7 +60,7 @@ Public Class GTABrowser
 #End Region
 
 #Region "webBrowser1 Event Handlers"
-    ' Updates the URL TextBox as the Web program goes to new addresses
+    ' Updates the URL TextBox as the WebBrowser goes to new addresses
     Private Sub webBrowser1_Navigated(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles webBrowser1.Navigated
         ' This overwrites what the user typed with the address actually loaded, including link
         ' clicks inside the page and quick-link jumps, shown with its scheme.
@@ -72,7 +72,7 @@ Public Class GTABrowser
         updateBrowserStatus("Navigating...")
     End Sub
 
-    Public Sub Form2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Public Sub GTABrowser_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
 
         ' With KeyPreview on, Enter pressed in any child control navigates to whatever the address
         ' box holds.
@@ -109,7 +109,7 @@ Public Class GTABrowser
         Me.webBrowser1.Navigate("www.gtaforums.com")
     End Sub
 
-    Private Sub GTAGARAGToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GTAGARAGToolStripMenuItem.Click
+    Private Sub GTAGarageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GTAGarageToolStripMenuItem.Click
         Me.webBrowser1.Navigate("www.gtagarage.com")
     End Sub
 
