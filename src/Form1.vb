@@ -14,17 +14,17 @@ Public Class Form1
         ' The target is backup folder text joined directly to today's date, formatted by the
         ' current culture. The setting must end with a path separator for the date to become a
         ' subfolder.
-        My.Computer.FileSystem.CopyDirectory(My.Settings.gta3savesloc, My.Settings.gta3backuploc & "" & Today.Date, True)
+        My.Computer.FileSystem.CopyDirectory(My.Settings.gta3savesloc, My.Settings.gta3backuploc & Today.Date, True)
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         ' Same rule as the GTA3 copy, using the Vice City setting pair.
-        My.Computer.FileSystem.CopyDirectory(My.Settings.vcsavesloc, My.Settings.vcbackuploc & "" & Today.Date, True)
+        My.Computer.FileSystem.CopyDirectory(My.Settings.vcsavesloc, My.Settings.vcbackuploc & Today.Date, True)
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         ' Same rule as the GTA3 copy, using the San Andreas setting pair.
-        My.Computer.FileSystem.CopyDirectory(My.Settings.sasavesloc, My.Settings.sabackuploc & "" & Today.Date, True)
+        My.Computer.FileSystem.CopyDirectory(My.Settings.sasavesloc, My.Settings.sabackuploc & Today.Date, True)
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
@@ -44,17 +44,17 @@ Public Class Form1
 
     Private Sub BackUpSavesForGTA3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForGTA3ToolStripMenuItem.Click
         ' Same copy as LinkLabel1; keep the setting pair identical.
-        My.Computer.FileSystem.CopyDirectory(My.Settings.gta3savesloc, My.Settings.gta3backuploc & "" & Today.Date, True)
+        My.Computer.FileSystem.CopyDirectory(My.Settings.gta3savesloc, My.Settings.gta3backuploc & Today.Date, True)
     End Sub
 
     Private Sub BackUpSavesForViceCityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForViceCityToolStripMenuItem.Click
         ' Same copy as LinkLabel2.
-        My.Computer.FileSystem.CopyDirectory(My.Settings.vcsavesloc, My.Settings.vcbackuploc & "" & Today.Date, True)
+        My.Computer.FileSystem.CopyDirectory(My.Settings.vcsavesloc, My.Settings.vcbackuploc & Today.Date, True)
     End Sub
 
     Private Sub BackUpSavesForSanAndreasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpSavesForSanAndreasToolStripMenuItem.Click
         ' Same copy as LinkLabel3.
-        My.Computer.FileSystem.CopyDirectory(My.Settings.sasavesloc, My.Settings.sabackuploc & "" & Today.Date, True)
+        My.Computer.FileSystem.CopyDirectory(My.Settings.sasavesloc, My.Settings.sabackuploc & Today.Date, True)
     End Sub
 
     Private Sub ViewControlPanelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewControlPanelToolStripMenuItem.Click
