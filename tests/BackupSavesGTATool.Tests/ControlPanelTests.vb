@@ -46,6 +46,34 @@ Public Class ControlPanelTests
     End Sub
 
     <Fact>
+    Public Sub SettingsSavedAndReloadedAsARestartDoesKeepTheDefaultsAndAChangedFolder()
+        Dim panel As Form1 = ShownForm1()
+        Dim saves As String = Path.GetFullPath("C:\Documents and Settings\dalsatra\My Documents\GTA Vice City User Files")
+        Directory.CreateDirectory(saves)
+        File.WriteAllText(Path.Combine(saves, "GTAVCsf1.b"), "slot one")
+        Dim backups As String = NewFolder() & Path.DirectorySeparatorChar
+        ' Mono's settings provider reads the config of the entry assembly, which xunit's AppDomain lacks:
+        ' point it at this run's own config, the program's App.config, and at a new user's file.
+        Const Hidden As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic
+        Dim provider As Object = My.Settings.Properties("gta3backuploc").Provider
+        Dim files As Object = provider.GetType().GetField("impl", Hidden).GetValue(provider)
+        files.GetType().GetMethod("CreateExeMap", Hidden).Invoke(files, Nothing)
+        Dim map As Object = files.GetType().GetField("exeMapCurrent", Hidden).GetValue(files)
+        map.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
+        map.LocalUserConfigFilename = Path.Combine(NewFolder(), "user.config")
+        map.RoamingUserConfigFilename = map.LocalUserConfigFilename
+        ' Drops what other tests set, as a start does.
+        My.Settings.Reload()
+        My.Settings.gta3backuploc = backups
+        My.Settings.Save()
+        My.Settings.Reload()
+
+        Assert.Equal(backups, My.Settings.gta3backuploc)
+        ClickLink(panel.LinkLabel2)
+        Assert.Equal("slot one", File.ReadAllText(Path.Combine(Path.GetFullPath("C:\BackUpSaves\GTAVC Saves\" & Today.Date), "GTAVCsf1.b")))
+    End Sub
+
+    <Fact>
     Public Sub MinimiseToTrayHidesThePanelAndViewControlPanelBringsItBack()
         Dim panel As Form1 = ShownForm1()
         ClickLink(panel.LinkLabel7)
